@@ -258,7 +258,7 @@ Public Class Magento2Conn
         fsgs(1).filters = ffs_store
 
 
-        SOLSO.searchCriteria = New Magento2_salesOrderRepositoryV1.FrameworkSearchCriteria()
+        SOLSO.searchCriteria = New Magento2_salesOrderRepositoryV1.FrameworkSearchCriteriaInterface()
         ' A page size of 1 limits each call to at most one order.
         SOLSO.searchCriteria.pageSize = 1
         SOLSO.searchCriteria.currentPage = 0

@@ -125,7 +125,7 @@ Public Class MagentoConn
             sessionid, categoryId, SKU, position, identifierType)
     End Sub
 
-    Function catalogCategoryCreate(ByVal parentCatId As String, ByVal magentoCatalog As MagentoSyncService.catalogCategoryEntityCreate, ByVal storeView) As Object Implements MagentoConnInterface.catalogCategoryCreate
+    Function catalogCategoryCreate(ByVal parentCatId As String, ByVal magentoCatalog As MagentoSyncService.catalogCategoryEntityCreate, ByVal storeView As Object) As Object Implements MagentoConnInterface.catalogCategoryCreate
         Return client.catalogCategoryCreate(sessionid, parentCatId, magentoCatalog, storeView)
     End Function
 
@@ -134,7 +134,7 @@ Public Class MagentoConn
     End Function
 
 
-    Sub catalogCategoryUpdate(ByVal categoryId As Integer, ByVal categoryData As MagentoSyncService.catalogCategoryEntityCreate, ByVal storeView) Implements MagentoConnInterface.catalogCategoryUpdate
+    Sub catalogCategoryUpdate(ByVal categoryId As Integer, ByVal categoryData As MagentoSyncService.catalogCategoryEntityCreate, ByVal storeView As Object) Implements MagentoConnInterface.catalogCategoryUpdate
         client.catalogCategoryUpdate(sessionid, categoryId, categoryData, storeView)
     End Sub
 
@@ -146,7 +146,7 @@ Public Class MagentoConn
         client.catalogInventoryStockItemUpdate(sessionid, product, data)
     End Sub
 
-    Sub catalogProductAttributeMediaCreate(ByVal product As String, ByVal data As MagentoSyncService.catalogProductAttributeMediaCreateEntity, ByVal identifierType As String, ByVal storeView) Implements MagentoConnInterface.catalogProductAttributeMediaCreate
+    Sub catalogProductAttributeMediaCreate(ByVal product As String, ByVal data As MagentoSyncService.catalogProductAttributeMediaCreateEntity, ByVal identifierType As String, ByVal storeView As Object) Implements MagentoConnInterface.catalogProductAttributeMediaCreate
         client.catalogProductAttributeMediaCreate(sessionid, product, data, identifierType, storeView)
     End Sub
 
@@ -154,7 +154,7 @@ Public Class MagentoConn
         client.catalogProductAttributeMediaRemove(sessionid, product, file, identifierType)
     End Sub
 
-    Function catalogProductAttributeMediaList(ByVal product As String, ByVal identifierType As String, ByVal storeView) As MagentoSyncService.catalogProductImageEntity() Implements MagentoConnInterface.catalogProductAttributeMediaList
+    Function catalogProductAttributeMediaList(ByVal product As String, ByVal identifierType As String, ByVal storeView As Object) As MagentoSyncService.catalogProductImageEntity() Implements MagentoConnInterface.catalogProductAttributeMediaList
         Return client.catalogProductAttributeMediaList(sessionid, product, identifierType, storeView)
     End Function
 
@@ -178,7 +178,7 @@ Public Class MagentoConn
     End Function
 
 
-    Sub catalogProductList(ByVal found() As MagentoSyncService.catalogProductEntity, ByVal filter As MagentoSyncService.filters, ByVal storeView) Implements MagentoConnInterface.catalogProductList
+    Sub catalogProductList(ByVal found() As MagentoSyncService.catalogProductEntity, ByVal filter As MagentoSyncService.filters, ByVal storeView As Object) Implements MagentoConnInterface.catalogProductList
         client.catalogProductList(found, sessionid, filter, storeView)
     End Sub
 

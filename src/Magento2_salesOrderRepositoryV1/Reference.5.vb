@@ -21,7 +21,6 @@ Namespace Magento2_salesOrderRepositoryV1
         ''' <summary>
         ''' Listeners are not part of the XML.
         ''' </summary>
-        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         ''' <summary>
@@ -205,7 +204,6 @@ Namespace Magento2_salesOrderRepositoryV1
             End Set
         End Property
         
-        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
@@ -406,7 +404,6 @@ Namespace Magento2_salesOrderRepositoryV1
             End Set
         End Property
         
-        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
@@ -442,7 +439,6 @@ Namespace Magento2_salesOrderRepositoryV1
             End Set
         End Property
         
-        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
