@@ -107,7 +107,7 @@ Public Class MyMessageInspector
     xmlDoc.LoadXml(requestString)
     xmlDoc.WriteTo(xw)
     ' The rewritten XML goes to a file named after the store view in the working directory, and
-    ' the new message is read back from that file. Calls for the same store view must not overlap.
+    ' the new message is read from the text saved there. Calls for the same store view must not overlap.
     xmlDoc.Save(fileName)
 
     xw.Flush()
@@ -118,7 +118,7 @@ Public Class MyMessageInspector
 
     Dim xws2 As New XmlReaderSettings
     xws2.ConformanceLevel = ConformanceLevel.Fragment
-    Dim xr As XmlTextReader = New XmlTextReader(fileName)
+    Dim xr As XmlTextReader = New XmlTextReader(New StringReader(LastRequestXML))
     xr.XmlResolver = Nothing
 
     ' Integer.MaxValue removes the header size limit on the rebuilt message.
@@ -177,7 +177,7 @@ Public Class MyMessageInspector
 
     Dim xws2 As New XmlReaderSettings
     xws2.ConformanceLevel = ConformanceLevel.Fragment
-    Dim xr As XmlTextReader = New XmlTextReader(fileName)
+    Dim xr As XmlTextReader = New XmlTextReader(New StringReader(LastResponseXML))
     xr.XmlResolver = Nothing
 
     Dim newRequest As System.ServiceModel.Channels.Message =
