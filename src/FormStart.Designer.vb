@@ -24,6 +24,8 @@ Partial Class FormStart
     Private Sub InitializeComponent()
         Me.ButtonSettings = New System.Windows.Forms.Button()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.ButtonImport = New System.Windows.Forms.Button()
+        Me.ListBoxAuftraege = New System.Windows.Forms.ListBox()
         Me.SuspendLayout()
         '
         'ButtonSettings
@@ -42,11 +44,29 @@ Partial Class FormStart
         Me.ProgressBar1.Size = New System.Drawing.Size(576, 23)
         Me.ProgressBar1.TabIndex = 1
         '
+        'ButtonImport
+        '
+        Me.ButtonImport.Location = New System.Drawing.Point(140, 12)
+        Me.ButtonImport.Name = "ButtonImport"
+        Me.ButtonImport.Size = New System.Drawing.Size(200, 41)
+        Me.ButtonImport.TabIndex = 2
+        Me.ButtonImport.Text = "Neue Bestellungen importieren"
+        Me.ButtonImport.UseVisualStyleBackColor = True
+        '
+        'ListBoxAuftraege
+        '
+        Me.ListBoxAuftraege.Location = New System.Drawing.Point(12, 65)
+        Me.ListBoxAuftraege.Name = "ListBoxAuftraege"
+        Me.ListBoxAuftraege.Size = New System.Drawing.Size(576, 238)
+        Me.ListBoxAuftraege.TabIndex = 3
+        '
         'FormStart
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(600, 352)
+        Me.Controls.Add(Me.ListBoxAuftraege)
+        Me.Controls.Add(Me.ButtonImport)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.ButtonSettings)
         Me.Name = "FormStart"
@@ -56,4 +76,6 @@ Partial Class FormStart
     End Sub
     Friend WithEvents ButtonSettings As System.Windows.Forms.Button
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ButtonImport As System.Windows.Forms.Button
+    Friend WithEvents ListBoxAuftraege As System.Windows.Forms.ListBox
 End Class

@@ -1,5 +1,10 @@
 Public Class FormStart
 
+    ''' <summary>
+    ''' The Auftrag rows of the last import; OrderSync adds each one it writes.
+    ''' </summary>
+    Public ListPopUps As New List(Of dsVorgang.buchvorgangRow)
+
     Private Sub FormStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             FormSettings.LoadSettings()
@@ -12,6 +17,16 @@ Public Class FormStart
         Using dialog As New FormSettings
             dialog.ShowDialog(Me)
         End Using
+    End Sub
+
+    Private Sub ButtonImport_Click(sender As Object, e As EventArgs) Handles ButtonImport.Click
+        ListPopUps.Clear()
+        Dim sync As New OrderSync
+        sync.ImportNewOrders()
+        ListBoxAuftraege.Items.Clear()
+        For Each vorgang In ListPopUps
+            ListBoxAuftraege.Items.Add("Auftrag " & vorgang.Nummer & ", Kunde " & vorgang.KundNr & ", " & vorgang.Woher)
+        Next
     End Sub
 
     ''' <summary>

@@ -32,8 +32,8 @@ Class OrderSync
         FormStart.setProgress(0)
 
 
-        If Not IsNothing(since) Then lastOrderCreated = since
-        If IsNothing(until) Then until = Now.AddDays(1)
+        If since <> Nothing Then lastOrderCreated = since
+        If until = Nothing Then until = Now.AddDays(1)
 
         magento.OpenConn("default")
 
@@ -229,7 +229,7 @@ Class OrderSync
                     ModuleLog.Log(ex)
                 End Try
 
-                If Not IsDBNull(item.product_options) Then
+                If Not String.IsNullOrEmpty(item.product_options) Then
                     _buchvorgang_artikelRow.Bezeichnung &= " (optionen in notiz)"
                 End If
 

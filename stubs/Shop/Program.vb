@@ -61,6 +61,8 @@ Module Program
         Dim bytes = Encoding.UTF8.GetBytes(answer.ToString(SaveOptions.DisableFormatting))
         context.Response.ContentType = If(envelope.Name.NamespaceName = Soap12, "application/soap+xml; charset=utf-8", "text/xml; charset=utf-8")
         context.Response.ContentLength64 = bytes.Length
+        ' One call a connection, so that clients keep no connection to a stand-in that was restarted.
+        context.Response.KeepAlive = False
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)
     End Sub
 

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Xml.Linq
 Imports IntraSell_DLL
 
 ''' <summary>
@@ -10,15 +11,34 @@ Public Class ShopFixture
 
     Public Const Bearer As String = "sample-bearer-token"
     Public ReadOnly DataFile As String = Path.GetTempFileName()
-    Private ReadOnly shop As Process
+    Private ReadOnly folder As String = AppDomain.CurrentDomain.BaseDirectory
+    Private shop As Process
 
     Public Sub New()
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        File.Copy(Path.Combine(folder, "shop.xml"), DataFile, True)
+        Start(Nothing)
+        UseSettings(Bearer, "default=1")
+    End Sub
+
+    ''' <summary>
+    ''' Restarts the stand-in on a new copy of the sample data, changed first when a change is given.
+    ''' </summary>
+    Public Sub Restart(Optional ByVal change As Action(Of XDocument) = Nothing)
+        [Stop]()
+        Start(change)
+    End Sub
+
+    Private Sub Start(ByVal change As Action(Of XDocument))
+        Dim data = XDocument.Load(Path.Combine(folder, "shop.xml"))
+        If change IsNot Nothing Then change(data)
+        data.Save(DataFile)
         shop = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "Shop.exe") & """ """ & DataFile & """ 8443 8480") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         ' It tells when it listens.
         shop.StandardOutput.ReadLine()
-        UseSettings(Bearer, "default=1")
+    End Sub
+
+    Private Sub [Stop]()
+        shop.Kill()
+        shop.WaitForExit()
     End Sub
 
     ''' <summary>
@@ -32,12 +52,12 @@ Public Class ShopFixture
         settings.Write("Magento2Sync.Store_Id", "1")
         settings.Write("Magento2Sync.Website_Id", "1")
         settings.Write("Magento2Sync.Root_Category_Id", "2")
+        settings.Write("intrasell_daten_2_ConnectionString", ErpDatabase.ConnectionString)
         FormSettings.LoadSettings()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        shop.Kill()
-        shop.WaitForExit()
+        [Stop]()
         File.Delete(DataFile)
     End Sub
 
