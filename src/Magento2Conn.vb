@@ -785,6 +785,8 @@ Public Class Magento2Conn
 
         Dim req = New Magento2_catalogProductAttributeMediaGalleryManagementV1.CatalogProductAttributeMediaGalleryManagementV1RemoveRequest
         req.sku = sku
+        ' The entry whose file is the one given; the list hands its id back in label.
+        req.entryId = (From image In catalogProductAttributeMediaList(sku, identifierType, Nothing) Where image.file = file).First.label
 
 
         Using scope As New OperationContextScope(client_catalog_media.InnerChannel)

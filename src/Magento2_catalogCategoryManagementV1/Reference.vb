@@ -15,7 +15,8 @@ Namespace Magento2_catalogCategoryManagementV1
         Private idField As Integer
         Private parentIdField As Integer
         Private nameField As String
-        Private childrenDataField As CatalogDataCategoryTreeInterface()
+        ' Starts empty: Mono's serializer leaves the field unset for an empty childrenData element.
+        Private childrenDataField As CatalogDataCategoryTreeInterface() = New CatalogDataCategoryTreeInterface(-1) {}
 
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)> _
         Public Property id() As Integer

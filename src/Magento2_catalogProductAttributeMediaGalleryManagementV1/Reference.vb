@@ -101,6 +101,7 @@ Namespace Magento2_catalogProductAttributeMediaGalleryManagementV1
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
         Private skuField As String
+        Private entryIdField As Integer
 
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)> _
         Public Property sku() As String
@@ -110,6 +111,17 @@ Namespace Magento2_catalogProductAttributeMediaGalleryManagementV1
             Set(value As String)
                 Me.skuField = value
                 Me.RaisePropertyChanged("sku")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)> _
+        Public Property entryId() As Integer
+            Get
+                Return Me.entryIdField
+            End Get
+            Set(value As Integer)
+                Me.entryIdField = value
+                Me.RaisePropertyChanged("entryId")
             End Set
         End Property
 

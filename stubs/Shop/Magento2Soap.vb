@@ -25,9 +25,49 @@ Module Magento2Soap
                 result = New XElement("result", Data.Root.Element("stores").Elements())
             Case "directoryCountryInformationAcquirerV1GetCountriesInfo"
                 result = New XElement("result", Data.Root.Element("countries").Elements())
+            Case "catalogCategoryManagementV1GetTree"
+                result = Tree("result", Entity("categories", "id", call_.Element("rootCategoryId").Value))
+            Case "catalogCategoryRepositoryV1Save"
+                result = New XElement("result", SaveCategory(call_.Element("category")).Nodes())
+            Case "catalogCategoryLinkRepositoryV1Save"
+                Dim link = call_.Element("productLink")
+                Dim categoryIds = CustomAttribute(Entity("products", "sku", link.Element("sku").Value), "category_ids")
+                If Not categoryIds.Value.Split(","c).Contains(link.Element("categoryId").Value) Then
+                    categoryIds.Value = String.Join(",", categoryIds.Value.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Concat({link.Element("categoryId").Value}))
+                End If
+                result = New XElement("result", "true")
+            Case "catalogProductRepositoryV1Save"
+                result = New XElement("result", SaveProduct(call_.Element("product")).Nodes())
+            Case "catalogProductRepositoryV1Get"
+                result = New XElement("result", Entity("products", "sku", call_.Element("sku").Value).Nodes())
+            Case "catalogProductWebsiteLinkRepositoryV1Save"
+                Dim link = call_.Element("productWebsiteLink")
+                Dim websites = ExtensionAttribute(Entity("products", "sku", link.Element("sku").Value), "websiteIds")
+                If Not websites.Elements().Any(Function(x) x.Value = link.Element("websiteId").Value) Then websites.Add(New XElement("item", link.Element("websiteId").Value))
+                result = New XElement("result", "true")
+            Case "catalogProductWebsiteLinkRepositoryV1DeleteById"
+                Dim websites = ExtensionAttribute(Entity("products", "sku", call_.Element("sku").Value), "websiteIds")
+                websites.Elements().Where(Function(x) x.Value = call_.Element("websiteId").Value).Remove()
+                result = New XElement("result", "true")
+            Case "catalogInventoryStockRegistryV1UpdateStockItemBySku"
+                Dim product = Entity("products", "sku", call_.Element("productSku").Value)
+                ExtensionAttribute(product, "stockItem").ReplaceNodes(New XElement("qty", call_.Element("stockItem").Element("qty").Value))
+                result = New XElement("result", product.Element("id").Value)
+            Case "catalogProductAttributeMediaGalleryManagementV1Create"
+                result = New XElement("result", AddImage(Entity("products", "sku", call_.Element("sku").Value), call_.Element("entry")))
+            Case "catalogProductAttributeMediaGalleryManagementV1GetList"
+                result = New XElement("result", Gallery(Entity("products", "sku", call_.Element("sku").Value)).Elements())
+            Case "catalogProductAttributeMediaGalleryManagementV1Remove"
+                Dim entry = Gallery(Entity("products", "sku", call_.Element("sku").Value)).Elements().FirstOrDefault(Function(x) x.Element("id").Value = call_.Element("entryId")?.Value)
+                If entry Is Nothing Then Throw New ShopFault("The image doesn't exist. Verify and try again.")
+                entry.Remove()
+                result = New XElement("result", "true")
+            Case "catalogAttributeSetRepositoryV1GetList"
+                result = SearchResult(Data.Root.Element("attributeSets"), call_.Element("searchCriteria"))
             Case Else
                 Throw New ShopFault("Operation " & operation & " is not served.")
         End Select
+        If Not operation.Contains("Get") Then Save()
         ' Like the shop, the answer names the service as it was called, store view included.
         Dim service = "https://" & request.Url.Authority & request.Url.AbsolutePath & "?services=" & request.QueryString("services")
         Return New XDocument(New XElement(env + "Envelope",
@@ -42,6 +82,101 @@ Module Magento2Soap
         Dim found = Data.Root.Element(list).Elements().FirstOrDefault(Function(x) x.Element(key)?.Value = value)
         If found Is Nothing Then Throw New ShopFault("The entity that was requested doesn't exist. Verify the entity and try again.")
         Return found
+    End Function
+
+    ''' <summary>
+    ''' A category with its subcategories; a leaf has an empty childrenData.
+    ''' </summary>
+    Private Function Tree(ByVal name As String, ByVal category As XElement) As XElement
+        Return New XElement(name, category.Nodes(), New XElement("childrenData",
+            Data.Root.Element("categories").Elements().Where(Function(x) x.Element("parentId").Value = category.Element("id").Value).Select(Function(x) Tree("item", x))))
+    End Function
+
+    ''' <summary>
+    ''' A new category under parentId, or the category with the id sent, changed.
+    ''' </summary>
+    Private Function SaveCategory(ByVal sent As XElement) As XElement
+        Dim category As XElement
+        If sent.Element("id") Is Nothing Then
+            category = New XElement("item", New XElement("id", NextId("categories", "id")), sent.Element("parentId"))
+            Data.Root.Element("categories").Add(category)
+        Else
+            category = Entity("categories", "id", sent.Element("id").Value)
+        End If
+        For Each field In {"name", "isActive", "includeInMenu"}
+            If sent.Element(field) IsNot Nothing Then category.SetElementValue(field, sent.Element(field).Value)
+        Next
+        Return category
+    End Function
+
+    ''' <summary>
+    ''' A new product (in website 1), or the product of that sku with the values sent; custom
+    ''' attributes not sent, its gallery, websites and stock stay.
+    ''' </summary>
+    Private Function SaveProduct(ByVal sent As XElement) As XElement
+        Dim product = New XElement("item", sent.Elements().Where(Function(x) x.Name <> "mediaGalleryEntries"))
+        ' Kept as the shop answers them: text values without the sender's type attributes.
+        product.Descendants("value").Attributes().Remove()
+        Dim known = Data.Root.Element("products").Elements().FirstOrDefault(Function(x) x.Element("sku").Value = sent.Element("sku").Value)
+        If known Is Nothing Then
+            product.SetElementValue("id", NextId("products", "id"))
+            ExtensionAttribute(product, "websiteIds").Add(New XElement("item", "1"))
+            Data.Root.Element("products").Add(product)
+        Else
+            product.SetElementValue("id", known.Element("id").Value)
+            For Each attribute In known.Descendants("customAttributes").Elements()
+                Dim code = attribute.Element("attributeCode").Value
+                If Not product.Descendants("attributeCode").Any(Function(x) x.Value = code) Then CustomAttribute(product, code).ReplaceWith(attribute.Element("value"))
+            Next
+            product.Add(known.Element("mediaGalleryEntries"), known.Element("extensionAttributes"))
+            known.ReplaceWith(product)
+        End If
+        For Each entry In sent.Descendants("mediaGalleryEntries").Elements()
+            AddImage(product, entry)
+        Next
+        Return product
+    End Function
+
+    ''' <summary>
+    ''' The value element of a product's custom attribute; a new, empty one when it has none.
+    ''' </summary>
+    Private Function CustomAttribute(ByVal product As XElement, ByVal code As String) As XElement
+        If product.Element("customAttributes") Is Nothing Then product.Add(New XElement("customAttributes"))
+        Dim attribute = product.Element("customAttributes").Elements().FirstOrDefault(Function(x) x.Element("attributeCode").Value = code)
+        If attribute Is Nothing Then
+            attribute = New XElement("item", New XElement("attributeCode", code), New XElement("value", ""))
+            product.Element("customAttributes").Add(attribute)
+        End If
+        Return attribute.Element("value")
+    End Function
+
+    ''' <summary>
+    ''' An element of the product's extension attributes (websiteIds, stockItem), made when missing.
+    ''' </summary>
+    Private Function ExtensionAttribute(ByVal product As XElement, ByVal name As String) As XElement
+        If product.Element("extensionAttributes") Is Nothing Then product.Add(New XElement("extensionAttributes"))
+        If product.Element("extensionAttributes").Element(name) Is Nothing Then product.Element("extensionAttributes").Add(New XElement(name))
+        Return product.Element("extensionAttributes").Element(name)
+    End Function
+
+    Private Function Gallery(ByVal product As XElement) As XElement
+        If product.Element("mediaGalleryEntries") Is Nothing Then product.Add(New XElement("mediaGalleryEntries"))
+        Return product.Element("mediaGalleryEntries")
+    End Function
+
+    ''' <summary>
+    ''' Adds a gallery entry, its file named after the image; the new entry's id.
+    ''' </summary>
+    Private Function AddImage(ByVal product As XElement, ByVal entry As XElement) As Integer
+        Dim id = 1 + Data.Root.Element("products").Descendants("mediaGalleryEntries").Elements().Select(Function(x) CInt(x.Element("id").Value)).DefaultIfEmpty(0).Max()
+        Gallery(product).Add(New XElement("item", New XElement("id", id),
+            entry.Elements().Where(Function(x) x.Name <> "content" AndAlso x.Name <> "id"),
+            New XElement("file", "/" & entry.Element("content").Element("name").Value)))
+        Return id
+    End Function
+
+    Private Function NextId(ByVal list As String, ByVal key As String) As Integer
+        Return 1 + Data.Root.Element(list).Elements().Select(Function(x) CInt(x.Element(key).Value)).DefaultIfEmpty(0).Max()
     End Function
 
     ''' <summary>
