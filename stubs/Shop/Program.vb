@@ -28,7 +28,7 @@ Module Program
             Try
                 Handle(context)
             Catch ex As Exception
-                Console.WriteLine(ex)
+                Console.Error.WriteLine(ex)
             Finally
                 context.Response.Close()
             End Try

@@ -54,6 +54,9 @@ Public Class ShopFixture
         settings.Write("Magento2Sync.Root_Category_Id", "2")
         settings.Write("intrasell_daten_2_ConnectionString", ErpDatabase.ConnectionString)
         FormSettings.LoadSettings()
+        ' The older API's sample user.
+        Global.Magento2Sync.My.MySettings.Default("Magento_username") = "sync"
+        Global.Magento2Sync.My.MySettings.Default("Magento_password") = "sample-api-key"
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
