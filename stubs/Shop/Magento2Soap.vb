@@ -31,10 +31,7 @@ Module Magento2Soap
                 result = New XElement("result", SaveCategory(call_.Element("category")).Nodes())
             Case "catalogCategoryLinkRepositoryV1Save"
                 Dim link = call_.Element("productLink")
-                Dim categoryIds = CustomAttribute(Entity("products", "sku", link.Element("sku").Value), "category_ids")
-                If Not categoryIds.Value.Split(","c).Contains(link.Element("categoryId").Value) Then
-                    categoryIds.Value = String.Join(",", categoryIds.Value.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Concat({link.Element("categoryId").Value}))
-                End If
+                AssignCategory(Entity("products", "sku", link.Element("sku").Value), link.Element("categoryId").Value)
                 result = New XElement("result", "true")
             Case "catalogProductRepositoryV1Save"
                 result = New XElement("result", SaveProduct(call_.Element("product")).Nodes())
@@ -138,9 +135,17 @@ Module Magento2Soap
     End Function
 
     ''' <summary>
+    ''' Adds the category to the product's category_ids, a comma-separated list.
+    ''' </summary>
+    Public Sub AssignCategory(ByVal product As XElement, ByVal categoryId As String)
+        Dim ids = CustomAttribute(product, "category_ids")
+        If Not ids.Value.Split(","c).Contains(categoryId) Then ids.Value = String.Join(",", ids.Value.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Concat({categoryId}))
+    End Sub
+
+    ''' <summary>
     ''' The value element of a product's custom attribute; a new, empty one when it has none.
     ''' </summary>
-    Private Function CustomAttribute(ByVal product As XElement, ByVal code As String) As XElement
+    Public Function CustomAttribute(ByVal product As XElement, ByVal code As String) As XElement
         If product.Element("customAttributes") Is Nothing Then product.Add(New XElement("customAttributes"))
         Dim attribute = product.Element("customAttributes").Elements().FirstOrDefault(Function(x) x.Element("attributeCode").Value = code)
         If attribute Is Nothing Then
@@ -153,13 +158,13 @@ Module Magento2Soap
     ''' <summary>
     ''' An element of the product's extension attributes (websiteIds, stockItem), made when missing.
     ''' </summary>
-    Private Function ExtensionAttribute(ByVal product As XElement, ByVal name As String) As XElement
+    Public Function ExtensionAttribute(ByVal product As XElement, ByVal name As String) As XElement
         If product.Element("extensionAttributes") Is Nothing Then product.Add(New XElement("extensionAttributes"))
         If product.Element("extensionAttributes").Element(name) Is Nothing Then product.Element("extensionAttributes").Add(New XElement(name))
         Return product.Element("extensionAttributes").Element(name)
     End Function
 
-    Private Function Gallery(ByVal product As XElement) As XElement
+    Public Function Gallery(ByVal product As XElement) As XElement
         If product.Element("mediaGalleryEntries") Is Nothing Then product.Add(New XElement("mediaGalleryEntries"))
         Return product.Element("mediaGalleryEntries")
     End Function
@@ -167,7 +172,7 @@ Module Magento2Soap
     ''' <summary>
     ''' Adds a gallery entry, its file named after the image; the new entry's id.
     ''' </summary>
-    Private Function AddImage(ByVal product As XElement, ByVal entry As XElement) As Integer
+    Public Function AddImage(ByVal product As XElement, ByVal entry As XElement) As Integer
         Dim id = 1 + Data.Root.Element("products").Descendants("mediaGalleryEntries").Elements().Select(Function(x) CInt(x.Element("id").Value)).DefaultIfEmpty(0).Max()
         Gallery(product).Add(New XElement("item", New XElement("id", id),
             entry.Elements().Where(Function(x) x.Name <> "content" AndAlso x.Name <> "id"),
@@ -175,7 +180,7 @@ Module Magento2Soap
         Return id
     End Function
 
-    Private Function NextId(ByVal list As String, ByVal key As String) As Integer
+    Public Function NextId(ByVal list As String, ByVal key As String) As Integer
         Return 1 + Data.Root.Element(list).Elements().Select(Function(x) CInt(x.Element(key).Value)).DefaultIfEmpty(0).Max()
     End Function
 

@@ -54,7 +54,7 @@ Module MagentoApi
                 Return Data.Root.Element("attributeSets").Elements().Select(Function(s) Entity("catalogProductAttributeSetEntity", {"set_id", s.Element("attributeSetId").Value, "name", s.Element("attributeSetName").Value}))
 
             Case "customerCustomerCreate"
-                Dim customer = New XElement("item", New XElement("id", NextId("customers")))
+                Dim customer = New XElement("item", New XElement("id", NextId("customers", "id")))
                 Data.Root.Element("customers").Add(customer)
                 SetFields(customer, arg("customerData"), {"email", "email", "firstname", "firstname", "lastname", "lastname"})
                 Return customer.Element("id").Value
@@ -91,7 +91,7 @@ Module MagentoApi
             Case "catalogCategoryCreate", "catalogCategoryUpdate"
                 Dim category As XElement
                 If operation = "catalogCategoryCreate" Then
-                    category = New XElement("item", New XElement("id", NextId("categories")), New XElement("parentId", text("parentId")), New XElement("name"))
+                    category = New XElement("item", New XElement("id", NextId("categories", "id")), New XElement("parentId", text("parentId")), New XElement("name"))
                     Data.Root.Element("categories").Add(category)
                 Else
                     category = Magento2Soap.Entity("categories", "id", text("categoryId"))
@@ -102,12 +102,11 @@ Module MagentoApi
                 Dim root = Magento2Soap.Entity("categories", "id", If(text("parentId") = "", "1", text("parentId")))
                 Return CategoryFields(root)
             Case "catalogCategoryAssignProduct"
-                Dim ids = CategoryIds(Product(text("product"), text("identifierType")))
-                If Not ids.Value.Split(","c).Contains(text("categoryId")) Then ids.Value = String.Join(",", ids.Value.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Concat({text("categoryId")}))
+                AssignCategory(Product(text("product"), text("identifierType")), text("categoryId"))
                 Return "true"
 
             Case "catalogProductCreate"
-                Dim created = New XElement("item", New XElement("id", NextId("products")), New XElement("sku", text("sku")), New XElement("name"),
+                Dim created = New XElement("item", New XElement("id", NextId("products", "id")), New XElement("sku", text("sku")), New XElement("name"),
                     New XElement("attributeSetId", text("set")), New XElement("price"), New XElement("typeId", text("type")))
                 Data.Root.Element("products").Add(created)
                 SetProduct(created, arg("productData"))
@@ -124,19 +123,15 @@ Module MagentoApi
                 Return arg("products").Elements().Select(Function(sku) Product(sku.Value, "sku")).Select(
                     Function(p) Entity("catalogInventoryStockItemEntity", {"sku", p.Element("sku").Value, "qty", If(p.Element("extensionAttributes")?.Element("stockItem")?.Element("qty")?.Value, "0")}))
             Case "catalogInventoryStockItemUpdate"
-                Dim target = Product(text("product"), "sku")
-                If target.Element("extensionAttributes") Is Nothing Then target.Add(New XElement("extensionAttributes"))
-                target.Element("extensionAttributes").SetElementValue("stockItem", "")
-                target.Element("extensionAttributes").Element("stockItem").Add(New XElement("qty", Field(arg("data"), "qty")))
+                ExtensionAttribute(Product(text("product"), "sku"), "stockItem").ReplaceNodes(New XElement("qty", Field(arg("data"), "qty")))
                 Return "1"
 
             Case "catalogProductAttributeMediaCreate"
-                Dim entries = Gallery(Product(text("product"), text("identifierType")))
                 Dim sent = arg("data")
-                Dim entry = New XElement("item", New XElement("id", 1 + Data.Root.Element("products").Descendants("mediaGalleryEntries").Elements().Select(Function(x) CInt(x.Element("id").Value)).DefaultIfEmpty(0).Max()),
-                    New XElement("mediaType", "image"), New XElement("label", Field(sent, "label")), New XElement("file", "/" & Field(Child(sent, "file"), "name")))
-                entries.Add(entry)
-                Return entry.Element("file").Value
+                Dim name = Field(Child(sent, "file"), "name")
+                AddImage(Product(text("product"), text("identifierType")), New XElement("entry", New XElement("mediaType", "image"), New XElement("label", Field(sent, "label")),
+                                                                                       New XElement("content", New XElement("name", name))))
+                Return "/" & name
             Case "catalogProductAttributeMediaList"
                 Return Gallery(Product(text("product"), text("identifierType"))).Elements().Select(Function(e) Entity("catalogProductImageEntity", {"file", e.Element("file").Value, "label", e.Element("label").Value}))
             Case "catalogProductAttributeMediaRemove"
@@ -227,7 +222,7 @@ Module MagentoApi
 
     Private Function ProductEntity(ByVal stored As XElement) As XElement
         Return New XElement(api + "catalogProductEntity", Entity("x", {"product_id", stored.Element("id").Value, "sku", stored.Element("sku").Value, "name", Value(stored, "name")}).Elements(),
-            New XElement(api + "category_ids", CategoryIds(stored).Value.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(id) New XElement(api + "string", id))))
+            New XElement(api + "category_ids", CustomAttribute(stored, "category_ids").Value.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(id) New XElement(api + "string", id))))
     End Function
 
     ''' <summary>
@@ -249,21 +244,6 @@ Module MagentoApi
             stored.Element("customAttributes").Add(New XElement("item", New XElement("attributeCode", "description"), New XElement("value", description)))
         End If
     End Sub
-
-    Private Function CategoryIds(ByVal stored As XElement) As XElement
-        If stored.Element("customAttributes") Is Nothing Then stored.Add(New XElement("customAttributes"))
-        Dim ids = stored.Element("customAttributes").Elements().FirstOrDefault(Function(a) a.Element("attributeCode").Value = "category_ids")
-        If ids Is Nothing Then
-            ids = New XElement("item", New XElement("attributeCode", "category_ids"), New XElement("value", ""))
-            stored.Element("customAttributes").Add(ids)
-        End If
-        Return ids.Element("value")
-    End Function
-
-    Private Function Gallery(ByVal stored As XElement) As XElement
-        If stored.Element("mediaGalleryEntries") Is Nothing Then stored.Add(New XElement("mediaGalleryEntries"))
-        Return stored.Element("mediaGalleryEntries")
-    End Function
 
     ' ---- helpers
 
@@ -324,10 +304,6 @@ Module MagentoApi
 
     Private Function Value(ByVal parent As XElement, ByVal name As String) As String
         Return If(parent.Element(name)?.Value, "")
-    End Function
-
-    Private Function NextId(ByVal list As String) As Integer
-        Return 1 + Data.Root.Element(list).Elements().Select(Function(x) CInt(x.Element("id").Value)).DefaultIfEmpty(0).Max()
     End Function
 
 End Module

@@ -32,8 +32,8 @@ Public Class ShopFixture
         If change IsNot Nothing Then change(data)
         data.Save(DataFile)
         shop = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "Shop.exe") & """ """ & DataFile & """ 8443 8480") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        ' It tells when it listens.
-        shop.StandardOutput.ReadLine()
+        ' It tells when it listens, and says nothing when it could not start.
+        If shop.StandardOutput.ReadLine() Is Nothing Then Throw New InvalidOperationException("The shop stand-in did not start: are its ports taken?")
     End Sub
 
     Private Sub [Stop]()
