@@ -11,10 +11,14 @@ Public Class ErpDatabase
         Execute("delete from buchvorgang; delete from `buchvorgang-artikel`; delete from ofAdressen; delete from `ofAdressen-weitere`; delete from grArtikel")
     End Sub
 
-    Public Shared Sub Execute(ByVal sql As String)
+    Public Shared Sub Execute(ByVal sql As String, ByVal ParamArray values As Object())
         Using conn As New MySqlConnection(ConnectionString)
             conn.Open()
-            Call New MySqlCommand(sql, conn).ExecuteNonQuery()
+            Dim cmd As New MySqlCommand(sql, conn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
         End Using
     End Sub
 

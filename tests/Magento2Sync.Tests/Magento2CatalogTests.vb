@@ -11,7 +11,6 @@ Public Class Magento2CatalogTests
 
     Public Sub New(ByVal shop As ShopFixture)
         Me.shop = shop
-        shop.Restart()
         ShopFixture.UseSettings(ShopFixture.Bearer, "default=1")
     End Sub
 

@@ -11,7 +11,6 @@ Public Class MagentoConnTests
 
     Public Sub New(ByVal shop As ShopFixture)
         Me.shop = shop
-        shop.Restart()
         ShopFixture.UseSettings("", "default=1")
         ErpDatabase.Clear()
         Global.Magento2Sync.My.MySettings.Default("SyncFolder") = Path.GetTempPath()
@@ -33,8 +32,8 @@ Public Class MagentoConnTests
         Assert.Equal(delivery!id, auftrag!KundNr2)
 
         Call New OrderSync().ImportNewOrders()
-        Dim withOptions = ErpDatabase.Rows("select * from buchvorgang where Woher = 'Online:order_id:1'").Single()
-        Dim line = ErpDatabase.Rows("select * from `buchvorgang-artikel` where Nummer = " & withOptions!Nummer.ToString & " and ID = 1").Single()
+        Dim withOptions = ErpDatabase.Rows("select * from buchvorgang").Single(Function(r) r!Woher = "Online:order_id:1")
+        Dim line = ErpDatabase.Rows("select * from `buchvorgang-artikel`").Single(Function(r) r!Nummer = withOptions!Nummer AndAlso r!ID = 1)
         Assert.Equal("Tea cup (optionen in notiz)", line!Bezeichnung)
         Assert.Equal("1 " & line!ArtNr.ToString & " Options: Farbe: rot", withOptions!Notiz)
         Assert.Equal(2, ErpDatabase.Rows("select * from buchvorgang").Length)

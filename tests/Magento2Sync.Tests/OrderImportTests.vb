@@ -38,7 +38,7 @@ Public Class OrderImportTests
         Assert.Equal(customers(0)!IDNR, auftraege(0)!KundNr)
         Assert.Equal("Graben 1", customers(0)!Adresse)
 
-        Dim lines = ErpDatabase.Rows("select * from `buchvorgang-artikel` where Nummer = 1 order by ID")
+        Dim lines = ErpDatabase.Rows("select * from `buchvorgang-artikel` order by Nummer, ID").Where(Function(r) r!Nummer = 1).ToArray()
         Assert.Equal({"Tea cup", "Flat Rate - Fixed"}, lines.Select(Function(r) CStr(r!Bezeichnung)))
         Assert.Equal({10D, 5D}, lines.Select(Function(r) CDec(r!Preis_Netto)))
         Assert.Equal({12D, 6D}, lines.Select(Function(r) CDec(r!Preis_Brutto)))
@@ -58,14 +58,14 @@ Public Class OrderImportTests
 
     <Fact>
     Public Sub KnownCustomerIsFoundByEmailAndPaymentMappingApplies()
-        ErpDatabase.Execute("insert into ofAdressen (IDNR, Email, Name) values (40, 'ben.huber@example.com', 'Huber')")
+        ErpDatabase.Execute("insert into ofAdressen (IDNR, Email) values (@p0, @p1)", 40, "ben.huber@example.com")
         Call New ClassSettings().Write("Magento2Sync.Mapping.banktransfer", "Vorauskasse")
         Try
             Call New OrderSync().ImportNewOrders()
         Finally
             Call New ClassSettings().Write("Magento2Sync.Mapping.banktransfer", "")
         End Try
-        Dim auftrag = ErpDatabase.Rows("select * from buchvorgang where Woher = 'Online:order_id:2'").Single()
+        Dim auftrag = ErpDatabase.Rows("select * from buchvorgang").Single(Function(r) r!Woher = "Online:order_id:2")
         Assert.Equal(40, CInt(auftrag!KundNr))
         Assert.Equal("Vorauskasse", auftrag!ZahlungsMethode)
         Assert.Equal(2, ErpDatabase.Rows("select * from ofAdressen").Length)
