@@ -207,7 +207,7 @@ Module Magento2Soap
     ''' <summary>
     ''' A filter field such as created_at names the element createdAt.
     ''' </summary>
-    Private Function ElementName(ByVal field As String) As String
+    Public Function ElementName(ByVal field As String) As String
         Dim parts = field.Split("_"c)
         Return parts(0) & String.Concat(parts.Skip(1).Select(Function(p) Char.ToUpper(p(0)) & p.Substring(1)))
     End Function

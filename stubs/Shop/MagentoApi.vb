@@ -259,14 +259,7 @@ Module MagentoApi
         For Each f In If(Child(filters, "complex_filter")?.Elements(), Enumerable.Empty(Of XElement)())
             If Child(f, "value") IsNot Nothing Then conditions.Add({Field(f, "key"), Field(Child(f, "value"), "key"), Field(Child(f, "value"), "value")})
         Next
-        Return list.Elements().Where(Function(e) conditions.All(Function(c) Magento2Soap.Matches(e, ElementName(e, c(0)), c(2), c(1)))).ToList()
-    End Function
-
-    Private Function ElementName(ByVal entity As XElement, ByVal key As String) As String
-        Dim parts = key.ToLower().Replace("_id", "_Id").Split("_"c)
-        Dim name = parts(0) & String.Concat(parts.Skip(1).Select(Function(p) Char.ToUpper(p(0)) & p.Substring(1)))
-        Dim found = entity.Elements().FirstOrDefault(Function(x) String.Equals(x.Name.LocalName, name, StringComparison.OrdinalIgnoreCase))
-        Return If(found Is Nothing, name, found.Name.LocalName)
+        Return list.Elements().Where(Function(e) conditions.All(Function(c) Magento2Soap.Matches(e, ElementName(c(0).ToLower()), c(2), c(1)))).ToList()
     End Function
 
     ''' <summary>
