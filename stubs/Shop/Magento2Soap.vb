@@ -34,9 +34,9 @@ Module Magento2Soap
                 AssignCategory(Entity("products", "sku", link.Element("sku").Value), link.Element("categoryId").Value)
                 result = New XElement("result", "true")
             Case "catalogProductRepositoryV1Save"
-                result = New XElement("result", SaveProduct(call_.Element("product")).Nodes())
+                result = New XElement("result", InServiceOrder(SaveProduct(call_.Element("product"))))
             Case "catalogProductRepositoryV1Get"
-                result = New XElement("result", Entity("products", "sku", call_.Element("sku").Value).Nodes())
+                result = New XElement("result", InServiceOrder(Entity("products", "sku", call_.Element("sku").Value)))
             Case "catalogProductWebsiteLinkRepositoryV1Save"
                 Dim link = call_.Element("productWebsiteLink")
                 Dim websites = ExtensionAttribute(Entity("products", "sku", link.Element("sku").Value), "websiteIds")
@@ -132,6 +132,16 @@ Module Magento2Soap
             AddImage(product, entry)
         Next
         Return product
+    End Function
+
+    ''' <summary>
+    ''' A product's elements in the order that the service's product type (CatalogDataProductInterface)
+    ''' gives them, and those it does not name (options, extensionAttributes) last, whatever order the
+    ''' data file holds them in: the client drops an element that comes out of its place.
+    ''' </summary>
+    Private Function InServiceOrder(ByVal product As XElement) As IEnumerable(Of XElement)
+        Dim order = {"id", "sku", "name", "attributeSetId", "price", "status", "typeId", "weight", "mediaGalleryEntries", "customAttributes"}
+        Return product.Elements().OrderBy(Function(x) Not order.Contains(x.Name.LocalName)).ThenBy(Function(x) Array.IndexOf(order, x.Name.LocalName))
     End Function
 
     ''' <summary>

@@ -55,8 +55,10 @@ Public Class Magento2CatalogTests
     <Fact>
     Public Sub AssignedCategoryIsListedWithTheProduct()
         conn.OpenConn()
-        conn.catalogCategoryAssignProduct(3, "CUP-1", 1, Nothing)
-        Assert.Equal({"4", "3"}, conn.catalogProductListBySKU("CUP-1")(0).category_ids)
+        conn.catalogProductCreate("simple", 9, "HERB-9", New catalogProductCreateEntity With {.name = "Minze lose", .price = "6.9"}, Nothing, Nothing)
+        conn.catalogCategoryAssignProduct(4, "HERB-9", 1, Nothing)
+        conn.catalogCategoryAssignProduct(3, "HERB-9", 1, Nothing)
+        Assert.Equal({"4", "3"}, conn.catalogProductListBySKU("HERB-9")(0).category_ids)
         Assert.Empty(conn.catalogProductListBySKU("NO-SUCH-SKU"))
     End Sub
 
