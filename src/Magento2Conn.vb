@@ -259,7 +259,7 @@ Public Class Magento2Conn
 
 
         SOLSO.searchCriteria = New Magento2_salesOrderRepositoryV1.FrameworkSearchCriteriaInterface()
-        ' A page size of 1 limits each call to at most one order.
+        ' pageSizeSpecified stays False, so no page size is sent and every matching order comes back.
         SOLSO.searchCriteria.pageSize = 1
         SOLSO.searchCriteria.currentPage = 0
         SOLSO.searchCriteria.filterGroups = fsgs
@@ -373,13 +373,13 @@ Public Class Magento2Conn
         mage1_order.shipping_description = mage2_order.shippingDescription  'trim((string)$shipping->getShippingDescription());
 
 
-        ' The shipping address id is also taken from the billing address id, to match the shipping
-        ' address mapped below from the billing address.
-        mage1_order.shipping_address_id = mage2_order.billingAddressId    'getShippingAddress().getCustomerAddressId();
+        ' The address of the first shipping assignment; an order without one, such as a virtual
+        ' order, keeps its billing address here.
+        Dim shippingAddress = If(mage2_order.extensionAttributes?.shippingAssignments?.FirstOrDefault()?.shipping?.address, mage2_order.billingAddress)
+        mage1_order.shipping_address_id = shippingAddress.entityId    'getShippingAddress().getCustomerAddressId();
         mage1_order.shipping_address = New salesOrderAddressEntity
 
-        'same as billing
-        mage1_order.shipping_address = MapAddress(mage2_order.billingAddress, mage1_order.shipping_address)
+        mage1_order.shipping_address = MapAddress(shippingAddress, mage1_order.shipping_address)
 
         mage1_order.shipping_description = mage2_order.shippingDescription
         ' shipping_method receives the shipping description text, not a method code.
@@ -829,7 +829,7 @@ Public Class Magento2Conn
 
         Dim req_attribute_set As Magento2_catalogAttributeSetRepositoryV1.CatalogAttributeSetRepositoryV1GetListRequest = New Magento2_catalogAttributeSetRepositoryV1.CatalogAttributeSetRepositoryV1GetListRequest
         req_attribute_set.searchCriteria = New Magento2_catalogAttributeSetRepositoryV1.FrameworkSearchCriteriaInterface
-        ' A page size of 1 limits each call to at most one attribute set.
+        ' pageSizeSpecified stays False, so no page size is sent and every attribute set comes back.
         req_attribute_set.searchCriteria.pageSize = 1
         req_attribute_set.searchCriteria.currentPage = 0
 

@@ -50,7 +50,7 @@ Public Class MagentoConn
     ''' </summary>
     Function salesOrderList(ByVal lastOrderCreated As Date, ByVal until As Date) As MagentoSyncService.salesOrderListEntity() Implements MagentoConnInterface.salesOrderList
         Dim prop As New MagentoSyncService.filters
-        prop.complex_filter = New MagentoSyncService.complexFilter(2) {}
+        prop.complex_filter = New MagentoSyncService.complexFilter(1) {}
         prop.complex_filter(0) = New MagentoSyncService.complexFilter
         ' Two conditions on the same key, gteq and lteq, bound the range from both sides. Both
         ' dates go through MagentoUtils.toMagentoDateFormat so the server can compare them.
@@ -190,7 +190,7 @@ Public Class MagentoConn
         Dim myFound(1) As MagentoSyncService.catalogProductEntity
 
         Dim prop As New MagentoSyncService.filters
-        prop.complex_filter = New MagentoSyncService.complexFilter(1) {}
+        prop.complex_filter = New MagentoSyncService.complexFilter(0) {}
         prop.complex_filter(0) = New MagentoSyncService.complexFilter
         prop.complex_filter(0).key = "SKU"
         prop.complex_filter(0).value = New MagentoSyncService.associativeEntity

@@ -139,8 +139,8 @@ Public Class MyMessageInspector
   End Function
 
   ''' <summary>
-  ''' Reverses ModifyRequest. The domain is mapped back first, then "/" + StoreView becomes
-  ''' "/default". For example, "/en/x" becomes "/default/x".
+  ''' Reverses ModifyRequest. The domain is mapped back first, then "/" + StoreView as a whole path
+  ''' segment becomes "/default". For example, "/en/x" becomes "/default/x".
   ''' </summary>
   Private Function ModifyResponse(ByRef request As Message, StoreView As String, domainStoreView As String) As Message
     Dim stream As New MemoryStream()
@@ -152,7 +152,8 @@ Public Class MyMessageInspector
     'Modify the result
     responseString = responseString.Replace(domainStoreView, "www.storefront.example")
 
-    responseString = responseString.Replace("/" + StoreView, "/default")
+    ' Only a whole path segment: "/en/x" and "/en?x" change, "/encoding" stays.
+    responseString = System.Text.RegularExpressions.Regex.Replace(responseString, "/" + System.Text.RegularExpressions.Regex.Escape(StoreView) + "(?=[/?#""'<\s]|$)", "/default")
 
     writer.Write(responseString)
     writer.Flush()

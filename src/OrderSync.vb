@@ -126,8 +126,8 @@ Class OrderSync
             rowOther2.Status = order.status
             rowOther2.MandantNr = My.MySettings.Default.MandantNr
             ' The test is on store_id, but the mapping looks up store_name.
-            If Not order.store_id Is Nothing Then
-                rowOther2.MandantNr = getIntraSellMandantForStoreName(order.store_name)
+            If Not info.store_id Is Nothing Then
+                rowOther2.MandantNr = getIntraSellMandantForStoreName(info.store_name)
             End If
 
             ' Every line below copies this Nummer and Typ as its link to the header.
@@ -143,7 +143,7 @@ Class OrderSync
             rowOther2.KundNr = KundNr
             ' Runs only when the addresses differ. KundNr2 gets the highest id among the
             ' customer's delivery addresses (Typ LI) with the same street.
-            If order.shipping_address_id <> order.billing_address_id Then
+            If info.shipping_address_id <> info.billing_address_id Then
                 Dim cmd As New MySqlCommand("select max(id) from `ofAdressen-weitere` where IDNR=@IDNR and Typ ='LI' and Adresse=@Adresse")
                 cmd.Parameters.AddWithValue("Idnr", KundNr)
                 cmd.Parameters.AddWithValue("Adresse", info.shipping_address.street)

@@ -73,6 +73,19 @@ Namespace Magento2_salesOrderRepositoryV1
     Public Class SalesDataOrderExtensionInterface
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
+        Private shippingAssignmentsField As SalesDataShippingAssignmentInterface()
+
+        <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0), _
+         System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=False)> _
+        Public Property shippingAssignments() As SalesDataShippingAssignmentInterface()
+            Get
+                Return Me.shippingAssignmentsField
+            End Get
+            Set(value As SalesDataShippingAssignmentInterface())
+                Me.shippingAssignmentsField = value
+                Me.RaisePropertyChanged("shippingAssignments")
+            End Set
+        End Property
 
         Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
 

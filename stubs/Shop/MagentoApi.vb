@@ -257,7 +257,9 @@ Module MagentoApi
             conditions.Add({Field(f, "key"), "eq", Field(f, "value")})
         Next
         For Each f In If(Child(filters, "complex_filter")?.Elements(), Enumerable.Empty(Of XElement)())
-            If Child(f, "value") IsNot Nothing Then conditions.Add({Field(f, "key"), Field(Child(f, "value"), "key"), Field(Child(f, "value"), "value")})
+            ' An empty entry breaks the shop's query.
+            If Child(f, "value") Is Nothing Then Throw New ShopFault("Invalid filter: a complex filter without key and value.")
+            conditions.Add({Field(f, "key"), Field(Child(f, "value"), "key"), Field(Child(f, "value"), "value")})
         Next
         Return list.Elements().Where(Function(e) conditions.All(Function(c) Magento2Soap.Matches(e, ElementName(c(0).ToLower()), c(2), c(1)))).ToList()
     End Function

@@ -24,7 +24,8 @@ Public Class Magento2ConnTests
         Assert.Equal("9", info.tax_amount)
         Assert.Equal("ben.huber@example.com", info.customer_email)
         Assert.Equal("Herrengasse 5", info.billing_address.street)
-        Assert.Equal("Huber KG", info.shipping_address.company)
+        Assert.Equal("Hauptplatz 3", info.shipping_address.street)
+        Assert.Equal("13", info.shipping_address_id)
         Assert.Equal("banktransfer", info.payment.method)
         Assert.Equal({"POT-1", "TEA-1"}, info.items.Select(Function(i) i.sku))
         Assert.Equal("12.5", info.items(0).price)
@@ -73,6 +74,12 @@ Public Class Magento2ConnTests
         Dim answer = conn.client_stores.Endpoint.Behaviors.Find(Of MyEndpointBehavior)().LastResponseXML
         Assert.Contains("https://www.storefront.example/default/soap/default?services=storeStoreRepositoryV1", answer)
         Assert.DoesNotContain("/en/", answer)
+
+        ' A file whose name starts like the store view keeps its name.
+        conn.catalogProductAttributeMediaCreate("CUP-1", New MagentoSyncService.catalogProductAttributeMediaCreateEntity With {
+            .label = "Engraved", .types = {"image"},
+            .file = New MagentoSyncService.catalogProductImageFileEntity With {.name = "engraved.jpg", .mime = "image/jpeg", .content = "AAAA"}}, Nothing, Nothing)
+        Assert.Equal("/engraved.jpg", conn.catalogProductAttributeMediaList("CUP-1", Nothing, Nothing).Last().file)
     End Sub
 
 End Class

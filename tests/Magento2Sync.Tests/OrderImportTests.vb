@@ -37,6 +37,9 @@ Public Class OrderImportTests
         Assert.Equal({"anna.berger@example.com", "ben.huber@example.com"}, customers.Select(Function(r) CStr(r!Email)))
         Assert.Equal(customers(0)!IDNR, auftraege(0)!KundNr)
         Assert.Equal("Graben 1", customers(0)!Adresse)
+        Dim delivery = ErpDatabase.Rows("select * from `ofAdressen-weitere`").Single()
+        Assert.Equal("Hauptplatz 3", delivery!Adresse)
+        Assert.Equal(delivery!id, auftraege(1)!KundNr2)
 
         Dim lines = ErpDatabase.Rows("select * from `buchvorgang-artikel` order by Nummer, ID").Where(Function(r) r!Nummer = 1).ToArray()
         Assert.Equal({"Tea cup", "Flat Rate - Fixed"}, lines.Select(Function(r) CStr(r!Bezeichnung)))
@@ -60,14 +63,17 @@ Public Class OrderImportTests
     Public Sub KnownCustomerIsFoundByEmailAndPaymentMappingApplies()
         ErpDatabase.Execute("insert into ofAdressen (IDNR, Email) values (@p0, @p1)", 40, "ben.huber@example.com")
         Call New ClassSettings().Write("Magento2Sync.Mapping.banktransfer", "Vorauskasse")
+        Call New ClassSettings().Write("Magento2Sync.Mandant.Default Store View", "2")
         Try
             Call New OrderSync().ImportNewOrders()
         Finally
             Call New ClassSettings().Write("Magento2Sync.Mapping.banktransfer", "")
+            Call New ClassSettings().Write("Magento2Sync.Mandant.Default Store View", "")
         End Try
         Dim auftrag = ErpDatabase.Rows("select * from buchvorgang").Single(Function(r) r!Woher = "Online:order_id:2")
         Assert.Equal(40, CInt(auftrag!KundNr))
         Assert.Equal("Vorauskasse", auftrag!ZahlungsMethode)
+        Assert.Equal(2, CInt(auftrag!MandantNr))
         Assert.Equal(2, ErpDatabase.Rows("select * from ofAdressen").Length)
     End Sub
 
