@@ -1,3 +1,4 @@
+Imports Magento2Sync.MagentoSyncService
 Imports Xunit
 
 Public Class Magento2ConnTests
@@ -76,9 +77,9 @@ Public Class Magento2ConnTests
         Assert.DoesNotContain("/en/", answer)
 
         ' A file whose name starts like the store view keeps its name.
-        conn.catalogProductAttributeMediaCreate("CUP-1", New MagentoSyncService.catalogProductAttributeMediaCreateEntity With {
+        conn.catalogProductAttributeMediaCreate("CUP-1", New catalogProductAttributeMediaCreateEntity With {
             .label = "Engraved", .types = {"image"},
-            .file = New MagentoSyncService.catalogProductImageFileEntity With {.name = "engraved.jpg", .mime = "image/jpeg", .content = "AAAA"}}, Nothing, Nothing)
+            .file = New catalogProductImageFileEntity With {.name = "engraved.jpg", .mime = "image/jpeg", .content = "AAAA"}}, Nothing, Nothing)
         Assert.Equal("/engraved.jpg", conn.catalogProductAttributeMediaList("CUP-1", Nothing, Nothing).Last().file)
     End Sub
 
