@@ -1,10 +1,4 @@
-Imports IntraSell.Web.Reference
-Imports System.Data.SqlClient
-Imports System.Security.Cryptography.X509Certificates
-Imports System.Net.Security
-Imports MySql.Data.MySqlClient
 Imports System.Xml.Serialization
-Imports Magento2Sync.com.magento.shop.syrarex_market.com
 
 Namespace Magento2_catalogProductRepositoryV1
 
