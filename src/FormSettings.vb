@@ -32,7 +32,7 @@ Public Class FormSettings
 
     End Sub
 
-    Private Sub FormStartMagento2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             LoadSettings()
             TextBoxMagento2_Bearer.text = My.Settings.Magento2_Bearer
@@ -66,7 +66,7 @@ Public Class FormSettings
             ClassSettings.Write("intrasell_daten_2_ConnectionString", TextBoxIntraSell.Text)
             ' Reloading copies the just written values into My.Settings, so the rest of the
             ' program sees them.
-            FormStartMagento2_Load(Nothing, Nothing)
+            FormSettings_Load(Nothing, Nothing)
             Me.Close()
         Catch ex As Exception
             ' On failure the dialog stays open, and keys written before the error stay written.

@@ -228,11 +228,10 @@ Public Class Magento2Conn
         'create order list
         Dim order As Magento2_salesOrderRepositoryV1.SalesDataOrderInterface
 
-        Dim i As Integer
         'Build the SearchCriteria
         'For very first approach we only want to search the last orders but also greater than the last imported order ID
         'Perhaps we need or should use a flag (Order Status?) to avoid to import a order twice
-        Dim SOLSO = New Magento2_salesOrderRepositoryV1.SalesOrderRepositoryV1GetListRequest()
+        Dim req = New Magento2_salesOrderRepositoryV1.SalesOrderRepositoryV1GetListRequest()
         ' Magento ANDs separate filter groups and ORs filters within one group. Two groups are
         ' therefore needed: created_at >= start AND store_id = Store_Id.
         Dim fsgs(1) As Magento2_salesOrderRepositoryV1.FrameworkSearchFilterGroup
@@ -258,11 +257,11 @@ Public Class Magento2Conn
         fsgs(1).filters = ffs_store
 
 
-        SOLSO.searchCriteria = New Magento2_salesOrderRepositoryV1.FrameworkSearchCriteriaInterface()
+        req.searchCriteria = New Magento2_salesOrderRepositoryV1.FrameworkSearchCriteriaInterface()
         ' pageSizeSpecified stays False, so no page size is sent and every matching order comes back.
-        SOLSO.searchCriteria.pageSize = 1
-        SOLSO.searchCriteria.currentPage = 0
-        SOLSO.searchCriteria.filterGroups = fsgs
+        req.searchCriteria.pageSize = 1
+        req.searchCriteria.currentPage = 0
+        req.searchCriteria.filterGroups = fsgs
 
         Dim resp As Magento2_salesOrderRepositoryV1.SalesOrderRepositoryV1GetListResponse
 
@@ -274,14 +273,12 @@ Public Class Magento2Conn
         Using scope As New OperationContextScope(client_sales.InnerChannel)
             OperationContext.Current.OutgoingMessageProperties.Add(Channels.HttpRequestMessageProperty.Name, hrmp)
 
-            resp = client_sales.salesOrderRepositoryV1GetList(SOLSO)
+            resp = client_sales.salesOrderRepositoryV1GetList(req)
         End Using
 
         ModuleLog.Log("Found " & resp.result.items.Length & " orders. Going to import the new orders since " & lastOrderCreated & " til " & until)
         lastOrderCreated = Now
 
-
-        i = 0
 
         ' With zero items this declares result(-1), an empty array, so the loop below does not
         ' run.
@@ -658,15 +655,15 @@ Public Class Magento2Conn
             res = client_category_mgmt.catalogCategoryManagementV1GetTree(req)
         End Using
 
-        Dim res_1 = New MagentoSyncService.catalogCategoryTree
-        MapTree(res.result, res_1)
-        Return res_1
+        Dim tree = New MagentoSyncService.catalogCategoryTree
+        MapTree(res.result, tree)
+        Return tree
 
 
     End Function
     ''' <summary>
-    ''' Copies the root node, then recurses through MapTree1 for each child. childrenData must be an
-    ''' empty array for leaves, not Nothing, or Count() throws.
+    ''' Copies the root node, then recurses through MapTreeNode for each child. childrenData must be
+    ''' an empty array for leaves, not Nothing, or Count() throws.
     ''' </summary>
     Private Sub MapTree(magento2 As Magento2_catalogCategoryManagementV1.CatalogDataCategoryTreeInterface,
                         magento1 As MagentoSyncService.catalogCategoryTree)
@@ -680,7 +677,7 @@ Public Class Magento2Conn
         For Each magentoT In magento2.childrenData
             Dim treeX As New catalogCategoryEntity
             magento1.children(i) = treeX
-            MapTree1(magentoT, treeX)
+            MapTreeNode(magentoT, treeX)
             i += 1
         Next
     End Sub
@@ -689,7 +686,7 @@ Public Class Magento2Conn
     ''' Same mapping as MapTree, but for catalogCategoryEntity nodes. The recursion depth equals the
     ''' depth of the category tree.
     ''' </summary>
-    Private Sub MapTree1(magento2 As Magento2_catalogCategoryManagementV1.CatalogDataCategoryTreeInterface,
+    Private Sub MapTreeNode(magento2 As Magento2_catalogCategoryManagementV1.CatalogDataCategoryTreeInterface,
                         magento1 As MagentoSyncService.catalogCategoryEntity)
 
         magento1.category_id = magento2.id
@@ -700,7 +697,7 @@ Public Class Magento2Conn
         For Each magentoT In magento2.childrenData
             Dim treeX As New catalogCategoryEntity
             magento1.children(i) = treeX
-            MapTree1(magentoT, treeX)
+            MapTreeNode(magentoT, treeX)
             i += 1
         Next
     End Sub
@@ -884,19 +881,19 @@ Public Class Magento2Conn
         ' When the description is Nothing, no custom attributes are sent at all.
         If Not productData.description Is Nothing Then
 
-            Dim custom_attibs(2) As Magento2_catalogProductRepositoryV1.FrameworkAttributeInterface
+            Dim custom_attribs(2) As Magento2_catalogProductRepositoryV1.FrameworkAttributeInterface
 
-            custom_attibs(0) = New Magento2_catalogProductRepositoryV1.FrameworkAttributeInterface()
-            custom_attibs(0).attributeCode = "description"
-            custom_attibs(0).value = productData.description
+            custom_attribs(0) = New Magento2_catalogProductRepositoryV1.FrameworkAttributeInterface()
+            custom_attribs(0).attributeCode = "description"
+            custom_attribs(0).value = productData.description
 
-            custom_attibs(1) = New Magento2_catalogProductRepositoryV1.FrameworkAttributeInterface()
-            custom_attibs(1).attributeCode = "short_description"
+            custom_attribs(1) = New Magento2_catalogProductRepositoryV1.FrameworkAttributeInterface()
+            custom_attribs(1).attributeCode = "short_description"
             ' Limited to 255 characters. For example, a 300-character description gives a
             ' 255-character short description, and shorter text is copied whole.
-            custom_attibs(1).value = Left(productData.description, 255)
+            custom_attribs(1).value = Left(productData.description, 255)
 
-            req.product.customAttributes = custom_attibs
+            req.product.customAttributes = custom_attribs
 
         End If
         If Not imageData Is Nothing Then
@@ -1039,17 +1036,17 @@ Public Class Magento2Conn
     ''' "image" at position 1), but as the product-repository type used in save requests.
     ''' </summary>
     Private Function MapImageData(data As catalogProductAttributeMediaCreateEntity) As Magento2_catalogProductRepositoryV1.CatalogDataProductAttributeMediaGalleryEntryInterface
-        Dim c_image_q = New Magento2_catalogProductRepositoryV1.CatalogDataProductAttributeMediaGalleryEntryInterface()
-        c_image_q.mediaType = "image"
-        c_image_q.label = data.label
-        c_image_q.position = 1
-        c_image_q.disabled = False
-        c_image_q.types = data.types
-        c_image_q.content = New Magento2_catalogProductRepositoryV1.FrameworkDataImageContentInterface()
-        c_image_q.content.type = data.file.mime
-        c_image_q.content.base64EncodedData = data.file.content
-        c_image_q.content.name = data.file.name
-        Return c_image_q
+        Dim entry = New Magento2_catalogProductRepositoryV1.CatalogDataProductAttributeMediaGalleryEntryInterface()
+        entry.mediaType = "image"
+        entry.label = data.label
+        entry.position = 1
+        entry.disabled = False
+        entry.types = data.types
+        entry.content = New Magento2_catalogProductRepositoryV1.FrameworkDataImageContentInterface()
+        entry.content.type = data.file.mime
+        entry.content.base64EncodedData = data.file.content
+        entry.content.name = data.file.name
+        Return entry
     End Function
 
 End Class

@@ -116,8 +116,6 @@ Public Class MyMessageInspector
     stream.Position = 0
     LastRequestXML = System.IO.File.ReadAllText(fileName)
 
-    Dim xws2 As New XmlReaderSettings
-    xws2.ConformanceLevel = ConformanceLevel.Fragment
     Dim xr As XmlTextReader = New XmlTextReader(New StringReader(LastRequestXML))
     xr.XmlResolver = Nothing
 
@@ -142,11 +140,11 @@ Public Class MyMessageInspector
   ''' Reverses ModifyRequest. The domain is mapped back first, then "/" + StoreView as a whole path
   ''' segment becomes "/default". For example, "/en/x" becomes "/default/x".
   ''' </summary>
-  Private Function ModifyResponse(ByRef request As Message, StoreView As String, domainStoreView As String) As Message
+  Private Function ModifyResponse(ByRef reply As Message, StoreView As String, domainStoreView As String) As Message
     Dim stream As New MemoryStream()
     Dim writer As New StreamWriter(stream)
 
-    Dim responseString As String = request.ToString
+    Dim responseString As String = reply.ToString
 
 
     'Modify the result
@@ -176,18 +174,16 @@ Public Class MyMessageInspector
     stream.Position = 0
     LastResponseXML = System.IO.File.ReadAllText(fileName)
 
-    Dim xws2 As New XmlReaderSettings
-    xws2.ConformanceLevel = ConformanceLevel.Fragment
     Dim xr As XmlTextReader = New XmlTextReader(New StringReader(LastResponseXML))
     xr.XmlResolver = Nothing
 
-    Dim newRequest As System.ServiceModel.Channels.Message =
+    Dim newReply As System.ServiceModel.Channels.Message =
             System.ServiceModel.Channels.Message.CreateMessage(
             xr,
             Integer.MaxValue,
-            request.Version)
+            reply.Version)
 
-    Return newRequest
+    Return newReply
 
   End Function
 

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports MySql.Data.MySqlClient
 Imports System.Math
 Imports IntraSell_DLL
@@ -121,26 +120,26 @@ Class OrderSync
             Dim KundNr As Integer = customerSync.ImportNewMagentoCustomer(info)
             ' create buchvorgang row for him with all information from sales_order entity
 
-            Dim rowOther2 As dsVorgang.buchvorgangRow = dsVorgang.buchvorgang.NewRow()
+            Dim buchvorgangRow As dsVorgang.buchvorgangRow = dsVorgang.buchvorgang.NewRow()
 
-            rowOther2.Status = order.status
-            rowOther2.MandantNr = My.MySettings.Default.MandantNr
+            buchvorgangRow.Status = order.status
+            buchvorgangRow.MandantNr = My.MySettings.Default.MandantNr
             ' The test is on store_id, but the mapping looks up store_name.
             If Not info.store_id Is Nothing Then
-                rowOther2.MandantNr = getIntraSellMandantForStoreName(info.store_name)
+                buchvorgangRow.MandantNr = getIntraSellMandantForStoreName(info.store_name)
             End If
 
             ' Every line below copies this Nummer and Typ as its link to the header.
-            rowOther2.Nummer = preise.GetNewVorgangNummer("AU", KundNr)
-            rowOther2.Typ = "AU"
-            rowOther2.Datum = order.created_at
-            rowOther2.Bezahlt = False ' sure it s not bezahlt yet
-            rowOther2.Ausgedruckt = False
-            rowOther2.Abgeschlossen = False
-            rowOther2.ErstelltAm = Now
-            rowOther2.Woher = "Online:order_id:" & order.order_id
-            If Not info.shipping_description Is Nothing Then rowOther2.TransportMethode = info.shipping_description
-            rowOther2.KundNr = KundNr
+            buchvorgangRow.Nummer = preise.GetNewVorgangNummer("AU", KundNr)
+            buchvorgangRow.Typ = "AU"
+            buchvorgangRow.Datum = order.created_at
+            buchvorgangRow.Bezahlt = False ' sure it s not bezahlt yet
+            buchvorgangRow.Ausgedruckt = False
+            buchvorgangRow.Abgeschlossen = False
+            buchvorgangRow.ErstelltAm = Now
+            buchvorgangRow.Woher = "Online:order_id:" & order.order_id
+            If Not info.shipping_description Is Nothing Then buchvorgangRow.TransportMethode = info.shipping_description
+            buchvorgangRow.KundNr = KundNr
             ' Runs only when the addresses differ. KundNr2 gets the highest id among the
             ' customer's delivery addresses (Typ LI) with the same street.
             If info.shipping_address_id <> info.billing_address_id Then
@@ -148,32 +147,32 @@ Class OrderSync
                 cmd.Parameters.AddWithValue("Idnr", KundNr)
                 cmd.Parameters.AddWithValue("Adresse", info.shipping_address.street)
                 Dim kundnr2 = intrasell.vars.FirstRow(cmd)
-                rowOther2.KundNr2 = kundnr2
+                buchvorgangRow.KundNr2 = kundnr2
             End If
 
             ' further order information
             ' information about payment of the order
-            rowOther2.Summe = toDecimal(info.subtotal)
-            rowOther2.SummeMWST = toDecimal(info.tax_amount)
+            buchvorgangRow.Summe = toDecimal(info.subtotal)
+            buchvorgangRow.SummeMWST = toDecimal(info.tax_amount)
             ' The subtotal excludes shipping and surcharge. Those are added further down when
             ' present.
-            rowOther2.SummeBrutto = toDecimal(info.subtotal) + toDecimal(info.tax_amount)
+            buchvorgangRow.SummeBrutto = toDecimal(info.subtotal) + toDecimal(info.tax_amount)
 
-            rowOther2.Notiz = info.customer_note_notify
+            buchvorgangRow.Notiz = info.customer_note_notify
 
 
             If Not IsNothing(info.payment) Then
-                rowOther2.ZahlungsMethode = info.payment.method
+                buchvorgangRow.ZahlungsMethode = info.payment.method
                 ' A mapped name replaces the shop's payment code only when a mapping exists.
                 ' Otherwise the raw code stays.
                 Dim zahlungsmethode As String = getMappingIS(info.payment.method)
                 If Not zahlungsmethode Is Nothing Then
-                    rowOther2.ZahlungsMethode = zahlungsmethode
+                    buchvorgangRow.ZahlungsMethode = zahlungsmethode
                 End If
             End If
 
 
-            dsVorgang.buchvorgang.AddbuchvorgangRow(rowOther2)
+            dsVorgang.buchvorgang.AddbuchvorgangRow(buchvorgangRow)
 
             ' Line IDs count up from 1 across items, then shipping, then surcharge.
             Dim pos As Int16 = 1
@@ -184,8 +183,8 @@ Class OrderSync
             For Each item As MagentoSyncService.salesOrderItemEntity In info.items
                 Dim _buchvorgang_artikelRow As dsVorgang._buchvorgang_artikelRow = dsVorgang._buchvorgang_artikel.NewRow()
                 _buchvorgang_artikelRow.ID = pos
-                _buchvorgang_artikelRow.Nummer = rowOther2.Nummer
-                _buchvorgang_artikelRow.Typ = rowOther2.Typ
+                _buchvorgang_artikelRow.Nummer = buchvorgangRow.Nummer
+                _buchvorgang_artikelRow.Typ = buchvorgangRow.Typ
 
                 Dim category As Object = Nothing ' "intrasell"
                 Try
@@ -201,7 +200,7 @@ Class OrderSync
 
                 Dim options As String = item.product_options
                 If Not String.IsNullOrEmpty(options) Then
-                    rowOther2.Notiz = rowOther2.Notiz & " " & _buchvorgang_artikelRow.ArtNr & " Options: " & parseOptions(options)
+                    buchvorgangRow.Notiz = buchvorgangRow.Notiz & " " & _buchvorgang_artikelRow.ArtNr & " Options: " & parseOptions(options)
                 End If
                 Try
                     _buchvorgang_artikelRow.Bezeichnung = item.name
@@ -252,8 +251,8 @@ Class OrderSync
             If toDecimal(info.shipping_amount) > 0 Then
                 Dim _buchvorgang_artikelRow As dsVorgang._buchvorgang_artikelRow = dsVorgang._buchvorgang_artikel.NewRow()
                 _buchvorgang_artikelRow.ID = pos
-                _buchvorgang_artikelRow.Nummer = rowOther2.Nummer
-                _buchvorgang_artikelRow.Typ = rowOther2.Typ
+                _buchvorgang_artikelRow.Nummer = buchvorgangRow.Nummer
+                _buchvorgang_artikelRow.Typ = buchvorgangRow.Typ
 
                 _buchvorgang_artikelRow.ErstelltAm = Now
                 _buchvorgang_artikelRow.ArtNr = Description2ArtNr(info.shipping_method)
@@ -266,15 +265,15 @@ Class OrderSync
 
                 dsVorgang._buchvorgang_artikel.Rows.Add(_buchvorgang_artikelRow)
                 pos += 1
-                rowOther2.Summe += _buchvorgang_artikelRow.Preis_Netto
-                rowOther2.SummeBrutto += _buchvorgang_artikelRow.Preis_Netto
+                buchvorgangRow.Summe += _buchvorgang_artikelRow.Preis_Netto
+                buchvorgangRow.SummeBrutto += _buchvorgang_artikelRow.Preis_Netto
             End If
 
             If toDecimal(info.base_fooman_surcharge_amount) > 0 Then
                 Dim _buchvorgang_artikelRow As dsVorgang._buchvorgang_artikelRow = dsVorgang._buchvorgang_artikel.NewRow()
                 _buchvorgang_artikelRow.ID = pos
-                _buchvorgang_artikelRow.Nummer = rowOther2.Nummer
-                _buchvorgang_artikelRow.Typ = rowOther2.Typ
+                _buchvorgang_artikelRow.Nummer = buchvorgangRow.Nummer
+                _buchvorgang_artikelRow.Typ = buchvorgangRow.Typ
 
 
                 _buchvorgang_artikelRow.ErstelltAm = Now
@@ -287,8 +286,8 @@ Class OrderSync
 
                 dsVorgang._buchvorgang_artikel.Rows.Add(_buchvorgang_artikelRow)
                 pos += 1
-                rowOther2.Summe += _buchvorgang_artikelRow.Preis_Netto
-                rowOther2.SummeBrutto += _buchvorgang_artikelRow.Preis_Netto
+                buchvorgangRow.Summe += _buchvorgang_artikelRow.Preis_Netto
+                buchvorgangRow.SummeBrutto += _buchvorgang_artikelRow.Preis_Netto
             End If
 
             ' The XML copy is written before the database save, named by order_id, so it remains
@@ -302,7 +301,7 @@ Class OrderSync
 
             ModuleLog.Log("done IntraSell Auftrag for magento order_id " & order.increment_id)
 
-            Return rowOther2
+            Return buchvorgangRow
         Catch ex As Exception
             ModuleLog.Log("error IntraSell Auftrag for magento order_id " & order.increment_id)
             ModuleLog.Log(ex)
@@ -312,7 +311,6 @@ Class OrderSync
 
     Public Sub ExportOrderStatus(Optional ByVal since As Date = Nothing, Optional ByVal order_increment_id As String = Nothing)
         FormStart.setProgress(0)
-        Dim i As Int16 = 0
         If Not IsNothing(since) Then lastOrderCreated = since
         
         magento.OpenConn("default")
