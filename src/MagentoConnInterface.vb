@@ -47,11 +47,11 @@ Interface MagentoConnInterface
     Function directoryCountryList() As MagentoSyncService.directoryCountryEntity()
 
     Sub catalogCategoryAssignProduct(ByVal categoryId As Integer, ByVal SKU As String, ByVal position As Integer, ByVal identifierType As String)
-    Function catalogCategoryCreate(ByVal parentCatId As String, ByVal magentoCatalog As MagentoSyncService.catalogCategoryEntityCreate, ByVal p3 As Object) As Object
-    Function catalogCategoryTree(ByVal p1 As Object, ByVal p2 As Object) As MagentoSyncService.catalogCategoryTree
-    Sub catalogCategoryUpdate(ByVal p1 As Integer, ByVal magentoCatalog As MagentoSyncService.catalogCategoryEntityCreate, ByVal p3 As Object)
+    Function catalogCategoryCreate(ByVal parentCatId As String, ByVal magentoCatalog As MagentoSyncService.catalogCategoryEntityCreate, ByVal storeView As Object) As Object
+    Function catalogCategoryTree(ByVal parentId As Object, ByVal storeView As Object) As MagentoSyncService.catalogCategoryTree
+    Sub catalogCategoryUpdate(ByVal categoryId As Integer, ByVal magentoCatalog As MagentoSyncService.catalogCategoryEntityCreate, ByVal storeView As Object)
 
-    Function catalogInventoryStockItemList(ByVal p1() As String) As MagentoSyncService.catalogInventoryStockItemEntity()
+    Function catalogInventoryStockItemList(ByVal products() As String) As MagentoSyncService.catalogInventoryStockItemEntity()
 
     Sub catalogInventoryStockItemUpdate(ByVal product As String, ByVal data As MagentoSyncService.catalogInventoryStockItemUpdateEntity)
 
@@ -71,7 +71,7 @@ Interface MagentoConnInterface
     ''' found is passed ByVal, so if an implementation assigns a new array to it, the caller does
     ''' not see that. Only changes to the elements of the caller's array come back.
     ''' </summary>
-    Sub catalogProductList(ByVal found() As MagentoSyncService.catalogProductEntity, ByVal filter As MagentoSyncService.filters, ByVal p3 As Object)
+    Sub catalogProductList(ByVal found() As MagentoSyncService.catalogProductEntity, ByVal filter As MagentoSyncService.filters, ByVal storeView As Object)
 
     Sub catalogProductUpdate(ByVal product As String, ByVal sku As String, ByVal productData As MagentoSyncService.catalogProductCreateEntity, ByVal imageData As MagentoSyncService.catalogProductAttributeMediaCreateEntity, ByVal storeView As String, ByVal identifierType As String)
 
