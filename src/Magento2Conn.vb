@@ -277,7 +277,6 @@ Public Class Magento2Conn
         End Using
 
         ModuleLog.Log("Found " & resp.result.items.Length & " orders. Going to import the new orders since " & lastOrderCreated & " til " & until)
-        lastOrderCreated = Now
 
 
         ' With zero items this declares result(-1), an empty array, so the loop below does not
@@ -608,10 +607,9 @@ Public Class Magento2Conn
         ' Every category link is saved at position 1.
         req.productLink.position = 1
 
-        Dim res As Magento2_catalogCategoryLinkRepositoryV1.CatalogCategoryLinkRepositoryV1SaveResponse
         Using scope As New OperationContextScope(client_category_link_repo.InnerChannel)
             OperationContext.Current.OutgoingMessageProperties.Add(Channels.HttpRequestMessageProperty.Name, hrmp)
-            res = client_category_link_repo.catalogCategoryLinkRepositoryV1Save(req)
+            client_category_link_repo.catalogCategoryLinkRepositoryV1Save(req)
         End Using
     End Sub
 
@@ -719,10 +717,9 @@ Public Class Magento2Conn
         req.category.includeInMenu = True
         req.category.includeInMenuSpecified = True
 
-        Dim res As Magento2_catalogCategoryRepositoryV1.CatalogCategoryRepositoryV1SaveResponse
         Using scope As New OperationContextScope(client_categories.InnerChannel)
             OperationContext.Current.OutgoingMessageProperties.Add(Channels.HttpRequestMessageProperty.Name, hrmp)
-            res = client_categories.catalogCategoryRepositoryV1Save(req)
+            client_categories.catalogCategoryRepositoryV1Save(req)
         End Using
     End Sub
 
@@ -910,14 +907,13 @@ Public Class Magento2Conn
     ''' zero stock are still sent afterwards. The return value is the website link response.
     ''' </summary>
     Public Function catalogProductCreate(type As String, [set] As Integer, sku As String, productData As catalogProductCreateEntity, imageData As catalogProductAttributeMediaCreateEntity, storeView As String) As Object Implements MagentoConnInterface.catalogProductCreate
-        Dim res As Magento2_catalogProductRepositoryV1.CatalogProductRepositoryV1SaveResponse
         Dim req = GetSaveRequest(sku, productData, imageData)
 
         'Save product
         Using scope As New OperationContextScope(client_catalog.InnerChannel)
             OperationContext.Current.OutgoingMessageProperties.Add(Channels.HttpRequestMessageProperty.Name, hrmp)
             Try
-                res = client_catalog.catalogProductRepositoryV1Save(req)
+                client_catalog.catalogProductRepositoryV1Save(req)
 
             Catch ex As Exception
                 ModuleLog.Log("catalogProductCreate Ignored Error: " & ex.Message)

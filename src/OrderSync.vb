@@ -146,8 +146,7 @@ Class OrderSync
                 Dim cmd As New MySqlCommand("select max(id) from `ofAdressen-weitere` where IDNR=@IDNR and Typ ='LI' and Adresse=@Adresse")
                 cmd.Parameters.AddWithValue("Idnr", KundNr)
                 cmd.Parameters.AddWithValue("Adresse", info.shipping_address.street)
-                Dim kundnr2 = intrasell.vars.FirstRow(cmd)
-                buchvorgangRow.KundNr2 = kundnr2
+                buchvorgangRow.KundNr2 = intrasell.vars.FirstRow(cmd)
             End If
 
             ' further order information
