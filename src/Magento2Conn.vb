@@ -1,12 +1,7 @@
-Imports System.Xml
-Imports System.Web
-Imports System.Net
 Imports System.ServiceModel
 Imports System.ServiceModel.Channels
-Imports System.ServiceModel.Description
 Imports Magento2Sync.MagentoSyncService
 Imports System.Linq
-Imports System.IO
 
 ''' <summary>
 ''' Implements MagentoConnInterface over the Magento 2 SOAP services. Each service gets its own WCF

@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' SOAP v2 connection: one session per instance, and every API method passes sessionid, so OpenConn
 ''' must succeed before any other call.

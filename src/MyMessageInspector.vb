@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.ServiceModel.Dispatcher
 Imports System.ServiceModel.Channels
 Imports System.Xml
 
