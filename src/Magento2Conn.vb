@@ -667,10 +667,10 @@ Public Class Magento2Conn
         ' A leaf with zero children gets an empty children array of length 0.
         ReDim magento1.children(magento2.childrenData.Count() - 1)
         Dim i As Integer = 0
-        For Each magentoT In magento2.childrenData
-            Dim treeX As New catalogCategoryEntity
-            magento1.children(i) = treeX
-            MapTreeNode(magentoT, treeX)
+        For Each magento2Child In magento2.childrenData
+            Dim magento1Child As New catalogCategoryEntity
+            magento1.children(i) = magento1Child
+            MapTreeNode(magento2Child, magento1Child)
             i += 1
         Next
     End Sub
@@ -687,10 +687,10 @@ Public Class Magento2Conn
         magento1.parent_id = magento2.parentId
         ReDim magento1.children(magento2.childrenData.Count() - 1)
         Dim i As Integer = 0
-        For Each magentoT In magento2.childrenData
-            Dim treeX As New catalogCategoryEntity
-            magento1.children(i) = treeX
-            MapTreeNode(magentoT, treeX)
+        For Each magento2Child In magento2.childrenData
+            Dim magento1Child As New catalogCategoryEntity
+            magento1.children(i) = magento1Child
+            MapTreeNode(magento2Child, magento1Child)
             i += 1
         Next
     End Sub
@@ -832,10 +832,10 @@ Public Class Magento2Conn
         If Not res_attribute_sets Is Nothing Then
             ReDim all_attribs_sets(res_attribute_sets.result.items.Count - 1)
             i = 0
-            For Each as1 In res_attribute_sets.result.items
+            For Each attributeSet In res_attribute_sets.result.items
                 all_attribs_sets(i) = New catalogProductAttributeSetEntity()
-                all_attribs_sets(i).set_id = as1.attributeSetId
-                all_attribs_sets(i).name = as1.attributeSetName
+                all_attribs_sets(i).set_id = attributeSet.attributeSetId
+                all_attribs_sets(i).name = attributeSet.attributeSetName
                 i = i + 1
             Next
 
